@@ -4,6 +4,7 @@
 ''' <summary>
 ''' Answers what a job opens modally on the test's own thread: the file dialog gets the given path
 ''' and "Open" (or "Cancel" when no path is given), every other box is closed. Each title is noted.
+''' Disposing deletes the given file.
 ''' </summary>
 Public Class Modals
     Implements IDisposable
@@ -35,6 +36,7 @@ Public Class Modals
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ticker.Dispose()
+        If fileToOpen IsNot Nothing Then File.Delete(fileToOpen)
     End Sub
 
     ''' <summary>Writes an fff file of the given lines and returns its path.</summary>
