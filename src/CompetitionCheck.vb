@@ -125,15 +125,25 @@ Public Module CompetitionCheck
             End If
             Return 1
         End If
-        ' The value must hold at least three "/"-separated fields, read as day, month, year. Each
-        ' must convert with CInt, or the call throws before any message is shown.
-        parts = Split(DateValue, "/")
-        dayin = parts(0)
-        monthin = parts(1)
-        yearin = parts(2)
-        dayincs = CInt(dayin)
-        monthincs = CInt(monthin)
-        yearincs = CInt(yearin)
+        ' The value must hold at least three "/"-separated fields, read as day, month, year. A
+        ' field that is missing or does not convert with CInt gets the format reminder and 1.
+        Try
+            parts = Split(DateValue, "/")
+            dayin = parts(0)
+            monthin = parts(1)
+            yearin = parts(2)
+            dayincs = CInt(dayin)
+            monthincs = CInt(monthin)
+            yearincs = CInt(yearin)
+        Catch ex As Exception
+            If My.Settings.Language = "EN" Then
+                MsgBox("Competition Date must be dd/mm/yyyy", , "Competition Date Format")
+            End If
+            If My.Settings.Language = "FR" Then
+                MsgBox("Date doit être jj/mm/aaaa", , "Format de date")
+            End If
+            Return 1
+        End Try
         ' Day and month are each range-checked on their own, with no link to each other or to the
         ' year.
         If dayincs < 1 Or dayincs > 31 Then

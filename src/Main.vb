@@ -361,6 +361,11 @@ Public Class Main
                         MsgBox("Line " & ex.Message & msg2)
                         ErrorCount = ErrorCount + 1
                         NumErrors.Text = ErrorCount.ToString
+                    Catch ex As IndexOutOfRangeException
+                        ' A line with too few fields is reported, counted and skipped.
+                        MsgBox("Line " & iLineCount & " " & msg2)
+                        ErrorCount = ErrorCount + 1
+                        NumErrors.Text = ErrorCount.ToString
                     End Try
                 End While
 

@@ -93,6 +93,20 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub CheckFile_ShortLines_AreReportedAndSkipped()
+        ' A first line of one field skips line 2; an athlete row of two fields is skipped itself.
+        Dim path As String = Modals.WriteFff("FFF", Header, "SHORT;Row",
+            "LEE;Sam;;M;CAN;;;;;;C03-456;;CEQ;;;3")
+        Using form As Main = ShowMain(), boxes As New Modals(path)
+            form.btnGetfff.PerformClick()
+            Assert.Equal({"Open EnGuarde fff file", "WindowsApplication1", "WindowsApplication1"}, boxes.Titles)
+            Assert.Equal("2", form.NumErrors.Text)
+            Assert.Equal({"Sam", "CEQ"}, {form.FirstName.Text, form.Club.Text})
+            Assert.Equal(Color.Red, form.Conclusion.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CheckFile_Cancel_ReadsNothing()
         Using form As Main = ShowMain(), boxes As New Modals()
             form.btnGetfff.PerformClick()

@@ -10,10 +10,12 @@ Public Class RuleTests
             Assert.Equal(1, CheckDate("32/06/" & year))
             Assert.Equal(1, CheckDate("15/13/" & year))
             Assert.Equal(1, CheckDate("15/06/" & (year + 2)))
+            Assert.Equal(1, CheckDate("15-06-" & year))
             Assert.Equal({"Missing Competition date",
                           "Date Error", "Competition Date Format",
                           "Date Error", "Competition Date Format",
-                          "Date Error", "Competition Date Format"}, boxes.Titles)
+                          "Date Error", "Competition Date Format",
+                          "Competition Date Format"}, boxes.Titles)
         End Using
     End Sub
 
