@@ -53,17 +53,11 @@ Public Class Main
          ByVal e As System.EventArgs) Handles btnGetfff.Click
 
         ' Initialize state
-        Dim i As Integer 'loop counter for length of array
-        Dim j As Integer 'loop counter for array contents
-        Dim l As Integer 'loop counter for determining amount of athletes
         Dim dataLine As String
         Dim expandedDataLine As String
         Dim dataArray() As String
         Dim expandedCompDataLine As String
         Dim compDataArray() As String
-        Dim athDataLine As String
-        Dim expandedAthDataLine As String
-        Dim athDataArray() As String
 
         'Competition Checks
         Dim CheckGenderTemp As Integer
@@ -104,22 +98,19 @@ Public Class Main
             Dim iLineCount As Integer 'Line counter
 
             'count number of athletes in file
-            Dim athLine As String
             iAthleteCount = 0
-            athLine = ""
             ' First pass only counts lines; no field is checked here.
             Using athleteCounter As New Microsoft.VisualBasic.FileIO.TextFieldParser(fffFile)
                 'Parse fff file and initiate handler if error is found
                 athleteCounter.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
                 athleteCounter.SetDelimiters(",", ";")
-                Dim athCurrentLine As String()
                 ' Loop through all fields in the file. 
                 While Not athleteCounter.EndOfData
                     ' The counter rises before ReadLine, so a line that throws still counts toward
                     ' the athlete total.
                     iAthleteCount = iAthleteCount + 1
                     Try
-                        athLine = athleteCounter.ReadLine
+                        athleteCounter.ReadLine()
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                         MsgBox(("Line " & ex.Message) & msg2)
                         ' A malformed line adds an error here and again when the second pass
@@ -144,7 +135,6 @@ Public Class Main
                 MyFileReader.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
                 MyFileReader.SetDelimiters(",", ";")
 
-                Dim currentLine As String()
                 iLineCount = 0
                 dataLine = ""
 
