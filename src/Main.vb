@@ -48,7 +48,7 @@ Public Class Main
         setLanguage()
     End Sub
 
-    Public Sub Button1_Click( _
+    Public Sub btnGetfff_Click( _
          ByVal sender As System.Object, _
          ByVal e As System.EventArgs) Handles btnGetfff.Click
 
