@@ -112,7 +112,7 @@ Public Class Main
                     Try
                         athleteCounter.ReadLine()
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
-                        MsgBox(("Line " & ex.Message) & msg2)
+                        MsgBox("Line " & ex.Message & msg2)
                         ' A malformed line adds an error here and again when the second pass
                         ' reaches it.
                         ErrorCount = ErrorCount + 1
@@ -449,9 +449,9 @@ Public Class Main
     End Sub
 
     Private Sub btnAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbout.Click
-        ' Chr(13) breaks the lines; the doubled one leaves a blank line before msg24.
-        MsgBox(msg21 & Chr(13) & msg22 & Chr(13) & _
-               msg23 & Chr(13) & Chr(13) & msg24 _
+        ' vbCr breaks the lines; the doubled one leaves a blank line before msg24.
+        MsgBox(msg21 & vbCr & msg22 & vbCr & _
+               msg23 & vbCr & vbCr & msg24 _
                , MsgBoxStyle.OkOnly, msg25)
 
 
